@@ -1,6 +1,9 @@
 Imports System.IO
 Imports SimpleDB
 
+' The forms share one display connection; test classes run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class SimpleDBTests
 
     ' Runs act on the first visible form that matches, once a modal loop has shown it.

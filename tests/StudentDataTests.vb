@@ -19,7 +19,8 @@ Public Class StandInServer
             Path.Combine(root, "stubs", "SqlServerStandIn", "bin", "Debug", "net10.0", "SqlServerStandIn.dll"), database,
             Path.Combine(root, "002_StudentManagerSolutionStudentDat", "src", "StudentData.sql"))
         server = Process.Start(New ProcessStartInfo("dotnet", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        If server.StandardOutput.ReadLine() Is Nothing Then Throw New InvalidOperationException("the SQL Server stand-in did not start")
+        Dim started As String = server.StandardOutput.ReadLine()
+        If started Is Nothing OrElse Not started.StartsWith("Listening") Then Throw New InvalidOperationException("the SQL Server stand-in did not start: " & started)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
