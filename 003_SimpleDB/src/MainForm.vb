@@ -33,22 +33,19 @@ Public Class MainForm
     End Sub
 
     Private Sub openButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openButton.Click
-        If openFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            database.FileName = openFileDialog.FileName
-            Try
-                database.load()
-            Catch ex As Exception
-                MessageBox.Show(ex.Message)
-            End Try
-            showWords()
-        End If
+        useFile(openFileDialog, AddressOf database.load)
     End Sub
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
-        If saveFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            database.FileName = saveFileDialog.FileName
+        useFile(saveFileDialog, AddressOf database.save)
+    End Sub
+
+    ' Asks for the file, then loads or saves it, showing the database's message when that fails.
+    Private Sub useFile(ByVal dialog As FileDialog, ByVal action As Action)
+        If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            database.FileName = dialog.FileName
             Try
-                database.save()
+                action()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
