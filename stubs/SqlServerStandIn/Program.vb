@@ -13,6 +13,7 @@ Imports Microsoft.Data.Sqlite
 Module Program
 
     Private Const PacketSize As Integer = 4096
+    Private Const ServerName As String = "SqlServerStandIn"
     ' SQL_Latin1_General_CP1_CI_AS: LCID 0x0409, code page 1252.
     Private ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
     Private ReadOnly DateBase As New DateTime(1900, 1, 1)
@@ -154,9 +155,8 @@ Module Program
         w.Write(CByte(&HE3)) : w.Write(CUShort(3 + Collation.Length))
         w.Write(CByte(7)) : w.Write(CByte(Collation.Length)) : w.Write(Collation) : w.Write(CByte(0))
         ' LOGINACK: SQL interface, TDS 7.4, program name and version.
-        Dim name As String = "SqlServerStandIn"
-        w.Write(CByte(&HAD)) : w.Write(CUShort(10 + name.Length * 2))
-        w.Write({1, &H74, 0, 0, 4}) : WriteBVarChar(w, name) : w.Write({15, 0, 0, 0})
+        w.Write(CByte(&HAD)) : w.Write(CUShort(10 + ServerName.Length * 2))
+        w.Write({1, &H74, 0, 0, 4}) : WriteBVarChar(w, ServerName) : w.Write({15, 0, 0, 0})
         WriteDone(w, &HFD, 0, 0, 0)
     End Sub
 
@@ -315,11 +315,10 @@ Module Program
     End Sub
 
     Private Sub WriteError(ByVal w As BinaryWriter, ByVal number As Integer, ByVal message As String)
-        Dim server As String = "SqlServerStandIn"
-        w.Write(CByte(&HAA)) : w.Write(CUShort(4 + 1 + 1 + 2 + message.Length * 2 + 1 + server.Length * 2 + 1 + 4))
+        w.Write(CByte(&HAA)) : w.Write(CUShort(4 + 1 + 1 + 2 + message.Length * 2 + 1 + ServerName.Length * 2 + 1 + 4))
         w.Write(number) : w.Write(CByte(1)) : w.Write(CByte(16))
         w.Write(CUShort(message.Length)) : w.Write(Encoding.Unicode.GetBytes(message))
-        WriteBVarChar(w, server) : w.Write(CByte(0)) : w.Write(1)
+        WriteBVarChar(w, ServerName) : w.Write(CByte(0)) : w.Write(1)
     End Sub
 
 End Module
