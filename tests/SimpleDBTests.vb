@@ -89,17 +89,19 @@ Public Class SimpleDBTests
         Dim database As New SimpleDatabase With {.FileName = path}
         database.add("A1", "first")
         database.add("B2", "second")
+        database.add("C3", "two" & Environment.NewLine & "lines")
         Assert.True(database.Modified)
         database.save()
         Assert.False(database.Modified)
-        Assert.Equal({"A1", "first", "B2", "second"}, File.ReadAllLines(path))
+        Assert.Equal({"A1", "first", "B2", "second", "C3", "two" & ChrW(&H2028) & "lines"}, File.ReadAllLines(path))
 
         Dim other As New SimpleDatabase With {.FileName = path}
         other.add("Z9", "gone")
         other.load()
         Assert.False(other.Modified)
-        Assert.Equal({"A1", "B2"}, other.WordList)
+        Assert.Equal({"A1", "B2", "C3"}, other.WordList)
         Assert.Equal("second", other("B2"))
+        Assert.Equal("two" & Environment.NewLine & "lines", other("C3"))
         File.Delete(path)
     End Sub
 
@@ -114,9 +116,14 @@ Public Class SimpleDBTests
         Dim missing = Assert.Throws(Of IOException)(Sub() database.load())
         Assert.Equal("There was an input-output error for " & database.FileName, missing.Message)
 
+        database.add("B2", "second")
+        database.FileName = Path.Combine(Path.GetTempPath(), "no-such-simpledb-folder", "file.txt")
+        Assert.Throws(Of IOException)(Sub() database.save())
+        Assert.Equal({"B2"}, database.WordList)
+        Assert.True(database.Modified)
+
         database.FileName = Path.GetTempFileName()
         File.WriteAllLines(database.FileName, {"A1", "first", "A1", "again"})
-        database.add("B2", "second")
         Dim repeated = Assert.Throws(Of ArgumentException)(Sub() database.load())
         Assert.Equal("There was a problem opening the file " & database.FileName, repeated.Message)
         Assert.Empty(database.WordList)

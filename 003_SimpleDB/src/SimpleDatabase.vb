@@ -4,6 +4,8 @@ Public Class SimpleDatabase
     Private fItem As Dictionary(Of String, String)
     Private fModified As Boolean
     Private fFileName As String
+    ' Stands for a line break inside a description in the file; ReadLine does not split on it.
+    Private Const LineSeparator As String = ChrW(&H2028)
 
     Public Sub New()
         Me.FileName = ""
@@ -58,9 +60,9 @@ Public Class SimpleDatabase
 
             Do While Not reader.EndOfStream
                 ' Each entry is two lines, ID then description, since arguments evaluate left to
-                ' right. A repeated ID throws ArgumentException, which is reported below as an
-                ' opening problem.
-                fItem.Add(reader.ReadLine, reader.ReadLine)
+                ' right; save stored the description's line breaks as line separators. A repeated
+                ' ID throws ArgumentException, which is reported below as an opening problem.
+                fItem.Add(reader.ReadLine, reader.ReadLine?.Replace(LineSeparator, Environment.NewLine))
             Loop
 
         Catch ex As ArgumentException
@@ -88,20 +90,18 @@ Public Class SimpleDatabase
 
         Try
             writer = New StreamWriter(FileName)
-            ' Writes the same two-line layout that load reads back.
+            ' Writes the same two-line layout that load reads back, so each of the description's
+            ' line breaks goes as one line separator.
             For Each key In WordList
                 writer.WriteLine(key)
-                writer.WriteLine(Description(key))
+                writer.WriteLine(Description(key)?.Replace(vbCrLf, LineSeparator).Replace(vbCr, LineSeparator).Replace(vbLf, LineSeparator))
             Next
             fModified = False
         Catch ex As ArgumentException
-            fItem.Clear()
             Throw New ArgumentException("There was a problem opening the file " & FileName)
         Catch ex As IO.IOException
-            fItem.Clear()
             Throw New IO.IOException("There was an input-output error for " & FileName)
         Catch ex As UnauthorizedAccessException
-            fItem.Clear()
             Throw New UnauthorizedAccessException("There was an unauthorised access error for " & FileName)
         Finally
             If Not writer Is Nothing Then
